@@ -8,6 +8,7 @@ Module Module_RTBBLib
     '---- DLL control ----
     Public hEnum As BridgeBoardEnum
     Public hDevice As BridgeBoard
+    Public HRTBBDEVICE As IntPtr
     Public I2C_Module As I2CModule
     Public GSMW_Module As ExtGSMWModule
     Public GPIO_Module As GPIOModule
@@ -16,8 +17,8 @@ Module Module_RTBBLib
     Public Device_OK As Boolean = False
     Public No_Device As String = "N/A"
     Public DataBuffer(255) As Byte
-    Public Status_Update_W As Boolean = False
-    Public Status_Update_R As Boolean = False
+    Public Status_Update_W As Boolean = True
+    Public Status_Update_R As Boolean = True
 
     Public Function Check_Eagleboard() As Boolean
         Dim bb_count As Integer
