@@ -37,21 +37,31 @@ Friend Module Bench
     End Function
 
     ''' <summary>
-    ''' Runs action; the first modal window it opens is handed to answer, which must close it.
+    ''' Runs action; the newest modal window it opens is handed to answer, which must close it.
     ''' </summary>
     Public Sub Answering(answer As Action(Of Form), action As Action)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
-                                       If open.Modal Then
-                                           timer.Stop()
-                                           answer(open)
-                                           Exit For
-                                       End If
-                                   Next
+                                   Dim newest As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(open) open.Modal)
+                                   If newest IsNot Nothing Then
+                                       timer.Stop()
+                                       answer(newest)
+                                   End If
                                End Sub
         timer.Start()
         action()
         timer.Dispose()
+    End Sub
+    ''' <summary>
+    ''' LOCK, with password typed into the dialog and OK pressed; a wrong one's message is closed
+    ''' and the dialog cancelled.
+    ''' </summary>
+    Public Sub TypePassword(form As Main, password As String)
+        Answering(Sub(dialog)
+                      Dim box As Password = dialog
+                      box.PasswordTextBox.Text = password
+                      Answering(Sub(message) message.Close(), Sub() box.btn_OK.PerformClick())
+                      If box.Visible Then box.btn_Cancel.PerformClick()
+                  End Sub, Sub() form.btn_lock.PerformClick())
     End Sub
 End Module
