@@ -42,7 +42,7 @@ Friend Module Bench
     Public Sub Answering(answer As Action(Of Form), action As Action)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   Dim newest As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(open) open.Modal)
+                                   Dim newest As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(open) open.Modal AndAlso open.Visible)
                                    If newest IsNot Nothing Then
                                        timer.Stop()
                                        answer(newest)
