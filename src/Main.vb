@@ -230,9 +230,10 @@ Partial Public Class Main
     ''' The field controls under root that belong to the selected part or to no part.
     ''' </summary>
     Private Iterator Function field_controls(root As Control) As IEnumerable(Of Control)
+        Dim selected As String = part_suffix()
         For Each ctl As Control In root.Controls
-            Dim part As String = field_name.Match(ctl.Name).Groups(5).Value
-            If field_name.IsMatch(ctl.Name) AndAlso (part = "" OrElse part = part_suffix()) Then Yield ctl
+            Dim m As System.Text.RegularExpressions.Match = field_name.Match(ctl.Name)
+            If m.Success AndAlso (m.Groups(5).Value = "" OrElse m.Groups(5).Value = selected) Then Yield ctl
             For Each inner As Control In field_controls(ctl)
                 Yield inner
             Next

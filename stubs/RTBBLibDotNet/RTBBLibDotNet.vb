@@ -61,8 +61,8 @@ Namespace RTBBLibDotNet
 
         ''' <summary>The first address at or above from that answered the scan, else -1.</summary>
         Public Function RTBB_I2CGetFirstValidSlaveAddr(ByRef slaves As GlobalVariable.I2CSLAVEADDR, from As Integer) As Integer
-            For id As Integer = Math.Max(from, 0) To 127
-                If slaves.Found IsNot Nothing AndAlso slaves.Found(id) Then Return id
+            For id As Integer = from To 127
+                If slaves.Found(id) Then Return id
             Next
             Return -1
         End Function
