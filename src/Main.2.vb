@@ -834,7 +834,7 @@ Partial Public Class Main
         Me.cbox_25_b2_0_C_E.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbox_25_b2_0_C_E.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbox_25_b2_0_C_E.FormattingEnabled = True
-        Me.cbox_25_b2_0_C_E.Items.AddRange(New Object() {"0ms", "1.560ms", "3.125ms", "6.250ms", "12.500ms", "9.000ms", "15.250ms", "14.500ms"})
+        Me.cbox_25_b2_0_C_E.Items.AddRange(New Object() {"0ms", "1.560ms", "3.125ms", "6.250ms", "12.500ms", "25.000ms", "50.000ms", "100.000ms"})
         Me.cbox_25_b2_0_C_E.Location = New System.Drawing.Point(97, 36)
         Me.cbox_25_b2_0_C_E.Name = "cbox_25_b2_0_C_E"
         Me.cbox_25_b2_0_C_E.Size = New System.Drawing.Size(81, 24)
@@ -1140,7 +1140,7 @@ Partial Public Class Main
         Me.cbox_25_b2_0_D.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbox_25_b2_0_D.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbox_25_b2_0_D.FormattingEnabled = True
-        Me.cbox_25_b2_0_D.Items.AddRange(New Object() {"0ms", "1.560ms", "3.125ms", "6.250ms", "12.500ms", "9.000ms", "15.250ms", "14.500ms"})
+        Me.cbox_25_b2_0_D.Items.AddRange(New Object() {"0ms", "1.560ms", "3.125ms", "6.250ms", "12.500ms", "25.000ms", "50.000ms", "100.000ms"})
         Me.cbox_25_b2_0_D.Location = New System.Drawing.Point(101, 33)
         Me.cbox_25_b2_0_D.Name = "cbox_25_b2_0_D"
         Me.cbox_25_b2_0_D.Size = New System.Drawing.Size(81, 24)

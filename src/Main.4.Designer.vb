@@ -243,7 +243,7 @@ Partial Class Main
         Me.cbox_25_b2_0_A.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbox_25_b2_0_A.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbox_25_b2_0_A.FormattingEnabled = True
-        Me.cbox_25_b2_0_A.Items.AddRange(New Object() {"0ms", "1.560ms", "3.125ms", "6.250ms", "12.500ms", "9.000ms", "15.250ms", "14.500ms"})
+        Me.cbox_25_b2_0_A.Items.AddRange(New Object() {"0ms", "1.560ms", "3.125ms", "6.250ms", "12.500ms", "25.000ms", "50.000ms", "100.000ms"})
         Me.cbox_25_b2_0_A.Location = New System.Drawing.Point(97, 37)
         Me.cbox_25_b2_0_A.Name = "cbox_25_b2_0_A"
         Me.cbox_25_b2_0_A.Size = New System.Drawing.Size(81, 24)

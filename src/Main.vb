@@ -60,6 +60,9 @@ Partial Public Class Main
                         cbox_IC.SelectedIndex = 3
                 End Select
             End If
+        Else
+            pic_connect.BackColor = Color.OrangeRed
+            Label_connect.Text = "Connect Fail!"
         End If
     End Sub
 

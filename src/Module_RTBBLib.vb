@@ -55,11 +55,11 @@ Module Module_RTBBLib
             ' HRTBBDEVICE next to hDevice.
             HRTBBDEVICE = RTBBLibDll.RTBB_ConnectToBridgeByIndex(0)
 
-            If IsDBNull(hDevice) Then
+            If hDevice Is Nothing Then
                 Main.status_bridge.Text = "No board detected"
             Else
                 I2C_Module = hDevice.GetI2CModule(0)
-                If IsDBNull(I2C_Module) Then Exit Function
+                If I2C_Module Is Nothing Then Exit Function
                 Call I2CScan(Main.cbox_ID)
             End If
         End If
@@ -112,7 +112,7 @@ Module Module_RTBBLib
         Else
             Main.status_error.Text = "I2C Write Error:" & i2c_status(i)
         End If
-        Return Result
+        Return i
     End Function
 
     ''' <summary>

@@ -1,7 +1,8 @@
 ' Stand-in for the bridge board's .NET library (RTBBLibDotNet), which can't be had here.
-' It simulates one USB bridge board, or none when the environment setting RTBB_BOARDS is 0,
-' and behind it one chip at I2C address &H18 with 256 byte registers kept in memory for the
-' life of the process. Only the members that the program calls are here.
+' It simulates one USB bridge board, or none when the environment setting RTBB_BOARDS is 0 (a
+' board found but refusing to connect when RTBB_CONNECT is 0), and behind it one chip at I2C
+' address &H18 with 256 byte registers kept in memory for the life of the process. Only the
+' members that the program calls are here.
 Namespace RTBBLibDotNet
 
     Public Class GlobalVariable
@@ -41,7 +42,7 @@ Namespace RTBBLibDotNet
 
     Public Class BridgeBoard
         Public Shared Function ConnectByIndex(boardEnum As BridgeBoardEnum, index As Integer) As BridgeBoard
-            If index >= boardEnum.RTBB_GetBoardCount() Then Return Nothing
+            If index >= boardEnum.RTBB_GetBoardCount() OrElse Environment.GetEnvironmentVariable("RTBB_CONNECT") = "0" Then Return Nothing
             Return New BridgeBoard()
         End Function
 
@@ -93,7 +94,7 @@ Namespace RTBBLibDotNet
     Public Class RTBBLibDll
         ''' <summary>The flat call's handle to a board: non-zero when the board is there.</summary>
         Public Shared Function RTBB_ConnectToBridgeByIndex(index As Integer) As IntPtr
-            Return If(index < BridgeBoardEnum.GetBoardEnum().RTBB_GetBoardCount(), New IntPtr(index + 1), IntPtr.Zero)
+            Return If(BridgeBoard.ConnectByIndex(BridgeBoardEnum.GetBoardEnum(), index) IsNot Nothing, New IntPtr(index + 1), IntPtr.Zero)
         End Function
     End Class
 

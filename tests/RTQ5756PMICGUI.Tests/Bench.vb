@@ -8,10 +8,12 @@ Friend Module Bench
     Public Const ChipID As Byte = &H18
 
     ''' <summary>
-    ''' A fresh Main, shown, in the state of a new start; boards sets RTBB_BOARDS for the stand-in.
+    ''' A fresh Main, shown, in the state of a new start, against a stand-in board that connects;
+    ''' boards sets RTBB_BOARDS for it.
     ''' </summary>
     Public Function StartMain(Optional boards As String = Nothing) As Main
         Environment.SetEnvironmentVariable("RTBB_BOARDS", boards)
+        Environment.SetEnvironmentVariable("RTBB_CONNECT", Nothing)
         Global.RTQ5756_PMIC_GUI.My.MyProject.Forms.Main = Nothing
         enter_hidden_mode = False
         Device_OK = False

@@ -38,12 +38,24 @@ Public Class ConnectTests
         Assert.All(form.data_i2c.Rows.Cast(Of DataGridViewRow), Sub(row) Assert.Equal("", row.Cells(1).Value))
     End Sub
     <Fact>
+    Public Sub Refresh_WhenTheBoardWontConnect_SaysNoBoard()
+        Dim form As Main = StartMain()
+        Environment.SetEnvironmentVariable("RTBB_CONNECT", "0")
+        form.btn_refresh.PerformClick()
+        Assert.Equal("No board detected", form.status_bridge.Text)
+        Assert.Equal("Connect Fail!", form.Label_connect.Text)
+        Assert.False(Device_OK)
+    End Sub
+
+    <Fact>
     Public Sub PickingASlaveAddress_ConnectsToTheChipThere()
         Dim form As Main = Connected(1)
         form.cbox_ID.Items.Add(No_Device)
         form.cbox_ID.SelectedItem = No_Device
         Assert.False(Device_OK)
         Assert.Equal(0, Device_ID)
+        Assert.Equal("Connect Fail!", form.Label_connect.Text)
+        Assert.Equal(Color.OrangeRed, form.pic_connect.BackColor)
         form.cbox_IC.SelectedIndex = 3
         form.cbox_ID.SelectedItem = "0x18"
         Assert.True(Device_OK)

@@ -28,6 +28,21 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub ResetDelay_ShowsTheDelayTheChipHolds_OnEachPart()
+        For part As Integer = 1 To 4
+            Dim form As Main = Connected(part)
+            Dim box As ComboBox = {form.cbox_25_b2_0_A, form.cbox_25_b2_0_B, form.cbox_25_b2_0_C_E, form.cbox_25_b2_0_D}(part - 1)
+            Dim shown As New List(Of String)
+            For value As Integer = 4 To 7
+                reg_write(ChipID, &H25, value)
+                form.btn_read_All.PerformClick()
+                shown.Add(box.Text)
+            Next
+            Assert.Equal({"12.500ms", "25.000ms", "50.000ms", "100.000ms"}, shown)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ApplyMain_WritesTheChangedFieldsOnly()
         Dim form As Main = Connected(2)
         reg_write(ChipID, &H49, &H5C)
