@@ -67,8 +67,6 @@ Partial Public Class Main
     End Sub
 
     Private Sub cbox_IC_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbox_IC.SelectedIndexChanged
-        Dim ReadBack As Integer
-
         ' All panels are hidden first, so only the selected variant's set stays visible.
         Panel_status_A.Visible = False
         Panel_status_B.Visible = False
@@ -138,7 +136,7 @@ Partial Public Class Main
         If enter_hidden_mode Then
             ' The write to &HF1 happens only with a connected device, but the hidden reads below
             ' run regardless.
-            If Device_OK Then ReadBack = reg_write(Device_ID, &HF1, &H96)
+            If Device_OK Then reg_write(Device_ID, &HF1, &H96)
             hidden_read_all()
             hidden_update()
         End If
