@@ -54,6 +54,7 @@ Friend Module Bench
         action()
         timer.Dispose()
     End Sub
+
     ''' <summary>
     ''' LOCK, with password typed into the dialog and OK pressed; a wrong one's message is closed
     ''' and the dialog cancelled.
