@@ -37,6 +37,7 @@ Public Class ConnectTests
         Assert.Equal("", form.txt_status.Text)
         Assert.All(form.data_i2c.Rows.Cast(Of DataGridViewRow), Sub(row) Assert.Equal("", row.Cells(1).Value))
     End Sub
+
     <Fact>
     Public Sub Refresh_WhenTheBoardWontConnect_SaysNoBoard()
         Dim form As Main = StartMain()
